@@ -1,0 +1,4 @@
+Partial Public Class FormKintoBarai
+    Inherits System.Windows.Forms.Form
+
+End Class
