@@ -330,7 +330,7 @@ Partial Public Class FormKintoBarai
 
     End Sub
 
-    Private Sub RBDen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RBDen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBDen21.CheckedChanged, RBDen22.CheckedChanged
         If RBDen21.Checked Then
             TBDen21.Visible = False
             TBDen21.Text = "0"
@@ -342,6 +342,20 @@ Partial Public Class FormKintoBarai
             TBDen23.Text = ""
             LDen21.Visible = True
         End If
+    End Sub
+
+    '電気データ（基本;TBDen21;22;24;25;27;28;30;31;32;）を電気料金の設定項目へ
+    Private Sub DenDatSet(ByVal s As String)
+        Dim STZ() As String = Split(s, ";")
+        Dim TB() As TextBox = {TBDen21, TBDen22, TBDen24, TBDen25, TBDen27, TBDen28, TBDen30, TBDen31, TBDen32}
+        Dim i As Integer
+        ' 基本/最低を先に選ぶ（RBDen_CheckedChanged が TBDen21 を戻すため）
+        If STZ(0) = "True" Then RBDen21.Checked = True
+        If STZ(0) = "False" Then RBDen22.Checked = True
+        ' 足りない項目は、そのまま
+        For i = 1 To Min(UBound(STZ), 9)
+            TB(i - 1).Text = STZ(i)
+        Next
     End Sub
 
     Private Sub TBDen_Set_In(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TBDen31.GotFocus

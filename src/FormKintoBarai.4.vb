@@ -3,6 +3,17 @@ Partial Public Class FormKintoBarai
 
 #Region " Windows Form Designer generated code "
 
+    Public Sub New()
+        MyBase.New()
+
+        'この呼び出しは Windows フォーム デザイナで必要です。
+        InitializeComponent()
+
+        'InitializeComponent() 呼び出しの後に初期化を追加します。
+        ReDim FullFileName(2)
+        ReDim SyoSet(3)
+    End Sub
+
 #End Region
 
 End Class

@@ -8,7 +8,7 @@ Partial Public Class FormKintoBarai
     Private Sub FormKinto_Load( _
         ByVal sender As Object, _
         ByVal e As System.EventArgs _
-        )
+        ) Handles MyBase.Load
 
         ' The bitmap is sized to pDrawWindow when the form loads and does not follow later size
         ' changes.
@@ -213,6 +213,9 @@ Partial Public Class FormKintoBarai
         ' Both loaders run after FullFileName has been filled and the grid has been bound.
         Call KinKouYomikomi()
         Call KinKouKouYomikomi()
+
+        ' 設定の起動ページを開く
+        TabControlKinKou.SelectedIndex = SyoSet(0)
 
     End Sub
 

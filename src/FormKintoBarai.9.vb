@@ -10,6 +10,80 @@ Imports System.Xml
 Partial Public Class FormKintoBarai
     Inherits System.Windows.Forms.Form
 
+    '均等払い光熱費の読込 KinKou3.xml
+    Private Sub KinKouYomikomi()
+        ' ファイルが無い時は、メッセージを出さずに画面をそのままにする
+        On Error Resume Next
+        Dim XmlDoc As New System.Xml.XmlDocument
+        Dim STZ(), s As String
+        Dim i As Integer
+
+        XmlDoc.Load(FullFileName(0))
+        STZ = Split(XmlDoc.DocumentElement("設定").InnerText, ";")
+        For i = 0 To 3
+            SyoSet(i) = CInt(STZ(i))
+        Next
+        '起動ページ
+        RadioButtonSyoki1.Checked = (STZ(0) = "0")
+        RadioButtonSyoki2.Checked = (STZ(0) = "1")
+        RadioButtonSyoki3.Checked = (STZ(0) = "4")
+        RadioButtonSyoki4.Checked = (STZ(0) = "5")
+
+        KinKouYomikomiSet(XmlDoc.DocumentElement("均等払い").InnerText, _
+            TBKin11, TBKin12, TBKin13, RBKin1, TBKin21, TBKin22, TBKin23, TBKin31, TBKin32)
+        RBKin2.Checked = Not RBKin1.Checked
+        ' 電気は、指数の後の残り全部が TBDenDat1 の文字列
+        s = XmlDoc.DocumentElement("電気").InnerText
+        KinKouYomikomiSet(s, TBDen11, TBDen12, TBDen13, TBDen14)
+        TBDenDat1.Text = Split(s, ";", 5)(4)
+        KinKouYomikomiSet(XmlDoc.DocumentElement("ガス").InnerText, _
+            TBGas11, TBGas12, TBGas13, TBGas14, TBGas21, TBGas22, TBGas23, TBGas24, _
+            TBGas26, TBGas27, TBGas28, TBGas30, TBGas31, TBGas32)
+        KinKouYomikomiSet(XmlDoc.DocumentElement("水道").InnerText, _
+            TBSui11, TBSui12, TBSui13, TBSui14, TBSui21, TBSui22, TBSui24, TBSui25, _
+            TBSui31, TBSui32, TBSui34, TBSui35, TBSui2_12, TBSui2_13, TBSui2_15, TBSui2_16, _
+            TBSui2_18, TBSui2_19, TBSui2_21, TBSui2_22, TBSui2_32, TBSui2_33, TBSui2_35, TBSui2_36, _
+            TBSui2_38, TBSui2_39, TBSui2_41, TBSui2_42, RBSui2_51, TBSui2_51, TBSui2_52, TBSui2_53)
+        RBSui2_52.Checked = Not RBSui2_51.Checked
+        TBDenDat11.Text = XmlDoc.DocumentElement("北海道電力").InnerText
+        TBDenDat12.Text = XmlDoc.DocumentElement("東北電力").InnerText
+        TBDenDat13.Text = XmlDoc.DocumentElement("東京電力").InnerText
+        TBDenDat14.Text = XmlDoc.DocumentElement("中部電力").InnerText
+        TBDenDat15.Text = XmlDoc.DocumentElement("北陸電力").InnerText
+        TBDenDat16.Text = XmlDoc.DocumentElement("関西電力").InnerText
+        TBDenDat17.Text = XmlDoc.DocumentElement("中国電力").InnerText
+        TBDenDat18.Text = XmlDoc.DocumentElement("四国電力").InnerText
+        TBDenDat19.Text = XmlDoc.DocumentElement("九州電力").InnerText
+        TBDenDat20.Text = XmlDoc.DocumentElement("沖縄電力").InnerText
+        ' 電力会社を選ぶ間は RBDenDat_CheckedChanged を止める
+        DenDatFg = 0
+        KinKouYomikomiSet(XmlDoc.DocumentElement("電力データ").InnerText, _
+            RBDenDat1, RBDenDat11, RBDenDat12, RBDenDat13, RBDenDat14, RBDenDat15, _
+            RBDenDat16, RBDenDat17, RBDenDat18, RBDenDat19, RBDenDat20)
+        KinKouYomikomiSet(XmlDoc.DocumentElement("電力データ料金").InnerText, _
+            TBDenDat2, TBDenDat21, TBDenDat22, TBDenDat23, TBDenDat24, TBDenDat25, _
+            TBDenDat26, TBDenDat27, TBDenDat28, TBDenDat29, TBDenDat30)
+        KinKouYomikomiSet(XmlDoc.DocumentElement("電気料Co2").InnerText, _
+            TBDenCo2_1, TBDenCo2_2, TBDenCo2_3, TBDenCo2_4, TBDenCo2_5, TBDenCo2_6, TBDenCo2_7, TBDenCo2_8)
+
+        '選択中の電力会社の電気データを電気料金へ
+        DenDatFg = 1
+        RBDenDat_CheckedChanged(Nothing, Nothing)
+    End Sub
+
+    ' ";"区切りの値を順に入れる（ラジオボタンは True/False）
+    Private Sub KinKouYomikomiSet(ByVal s As String, ByVal ParamArray c() As Control)
+        Dim STZ() As String = Split(s, ";")
+        Dim i As Integer
+        For i = 0 To UBound(c)
+            If TypeOf c(i) Is RadioButton Then
+                CType(c(i), RadioButton).Checked = (STZ(i) = "True")
+            Else
+                c(i).Text = STZ(i)
+            End If
+        Next
+    End Sub
+
     '均等払い光熱費の保存
     Private Sub KinKouHozon()
         Dim XmlDoc As New System.Xml.XmlDocument
@@ -263,7 +337,11 @@ Partial Public Class FormKintoBarai
     End Sub
 
     '初期設定数字
-    Private Sub RadioButtonSyoki_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RadioButtonSyoki_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) _
+    Handles RadioButtonSyoki1.GotFocus, RadioButtonSyoki2.GotFocus, RadioButtonSyoki3.GotFocus, RadioButtonSyoki4.GotFocus, _
+    RadioButtonSyoki11.GotFocus, RadioButtonSyoki12.GotFocus, RadioButtonSyoki13.GotFocus, _
+    RadioButtonSyoki31.GotFocus, RadioButtonSyoki32.GotFocus, RadioButtonSyoki33.GotFocus, RadioButtonSyoki34.GotFocus, _
+    RadioButtonSyoki35.GotFocus, RadioButtonSyoki36.GotFocus, RadioButtonSyoki37.GotFocus, RadioButtonSyoki38.GotFocus, RadioButtonSyoki39.GotFocus
         Dim STR1 As String
         ' This matches on the button's caption, so changing a caption stops that button setting
         ' SyoSet.
