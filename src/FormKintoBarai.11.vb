@@ -4,7 +4,7 @@ Partial Public Class FormKintoBarai
 
     '電気
     Private Sub RBDenDat_CheckedChanged(ByVal sender As System.Object, _
-    ByVal e As System.EventArgs) Handles RBDenDat1.CheckedChanged, RBDenDat11.CheckedChanged, RBDenDat12.CheckedChanged, RBDenDat13.CheckedChanged, RBDenDat14.CheckedChanged, RBDenDat15.CheckedChanged, RBDenDat16.CheckedChanged, RBDenDat20.CheckedChanged, RBDenDat19.CheckedChanged, RBDenDat18.CheckedChanged
+    ByVal e As System.EventArgs) Handles RBDenDat1.CheckedChanged, RBDenDat11.CheckedChanged, RBDenDat12.CheckedChanged, RBDenDat13.CheckedChanged, RBDenDat14.CheckedChanged, RBDenDat15.CheckedChanged, RBDenDat16.CheckedChanged, RBDenDat17.CheckedChanged, RBDenDat20.CheckedChanged, RBDenDat19.CheckedChanged, RBDenDat18.CheckedChanged
 
         ' A value of 0 switches this handler off. Every branch stores the chosen preset number (1
         ' for the unused slot), so once a preset is picked the handler stays on.

@@ -55,7 +55,7 @@ Public Class StartAndFileTests
         Window.RBKin1.Checked = True
         Window.RBSui2_51.Checked = True
         Window.MISet.PerformClick()
-        Window.RadioButtonSyoki3.Focus()
+        Window.RadioButtonSyoki4.Focus()
         Window.MIDenDat.PerformClick()
         Window.RBDenDat13.PerformClick()
         Assert.Equal({"KinKou3.xmlを保存します"}, Answer(Sub() Window.MIKinKouHoz.PerformClick()))
@@ -85,9 +85,9 @@ Public Class StartAndFileTests
                          {f.TBDen21.Text, f.TBDen22.Text, f.TBDen24.Text, f.TBDen25.Text, f.TBDen27.Text,
                           f.TBDen28.Text, f.TBDen30.Text, f.TBDen31.Text, f.TBDen32.Text})
             Assert.Equal("東京電力 の電気データ", f.LDen2.Text)
-            Assert.True(f.RadioButtonSyoki3.Checked)
+            Assert.True(f.RadioButtonSyoki4.Checked)
         Next
-        Assert.Equal(4, reopened.TabControlKinKou.SelectedIndex)
+        Assert.Equal(5, reopened.TabControlKinKou.SelectedIndex)
         reopened.Dispose()
     End Sub
 
