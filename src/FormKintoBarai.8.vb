@@ -216,6 +216,7 @@ Partial Public Class FormKintoBarai
 
         ' 設定の起動ページを開く
         TabControlKinKou.SelectedIndex = SyoSet(0)
+        DisplyFg = True
 
     End Sub
 
