@@ -15,7 +15,7 @@ Partial Public Class FormKintoBarai
         ' ファイルが無い時は、メッセージを出さずに画面をそのままにする
         On Error Resume Next
         Dim XmlDoc As New System.Xml.XmlDocument
-        Dim STZ(), s As String
+        Dim STZ() As String
         Dim i As Integer
 
         XmlDoc.Load(FullFileName(0))
@@ -33,9 +33,8 @@ Partial Public Class FormKintoBarai
             TBKin11, TBKin12, TBKin13, RBKin1, TBKin21, TBKin22, TBKin23, TBKin31, TBKin32)
         RBKin2.Checked = Not RBKin1.Checked
         ' 電気は、指数の後の残り全部が TBDenDat1 の文字列
-        s = XmlDoc.DocumentElement("電気").InnerText
-        KinKouYomikomiSet(s, TBDen11, TBDen12, TBDen13, TBDen14)
-        TBDenDat1.Text = Split(s, ";", 5)(4)
+        KinKouYomikomiSet(XmlDoc.DocumentElement("電気").InnerText, TBDen11, TBDen12, TBDen13, TBDen14)
+        TBDenDat1.Text = Split(XmlDoc.DocumentElement("電気").InnerText, ";", 5)(4)
         KinKouYomikomiSet(XmlDoc.DocumentElement("ガス").InnerText, _
             TBGas11, TBGas12, TBGas13, TBGas14, TBGas21, TBGas22, TBGas23, TBGas24, _
             TBGas26, TBGas27, TBGas28, TBGas30, TBGas31, TBGas32)

@@ -95,11 +95,13 @@ Public Class StartAndFileTests
     Public Sub ReadingWithoutTheFileLeavesTheFormAsItWas()
         Window.TBKin11.Text = "1,000"
         Window.TBGas11.Text = "30"
+        Window.TBDen11.Text = "250"
         Window.TBDenDat11.Text = Tariff
         Window.RBKin1.Checked = True
         Assert.Equal({"KinKou3.xmlを読込みます"}, Answer(Sub() Window.MIKinKouYom.PerformClick()))
         Assert.Equal("1,000", Window.TBKin11.Text)
         Assert.Equal("30", Window.TBGas11.Text)
+        Assert.Equal("250", Window.TBDen11.Text)
         Assert.Equal(Tariff, Window.TBDenDat11.Text)
         Assert.True(Window.RBKin1.Checked)
         Assert.True(Window.RBDenDat1.Checked)
