@@ -16,14 +16,6 @@ Public Class ElectricityTests
         Window.TBDen32.Text = "-20"
     End Sub
 
-    Private Function Breakdown() As List(Of String)
-        Dim lines As New List(Of String)
-        For Each item As Object In Window.LBDen1.Items
-            lines.Add(CStr(item))
-        Next
-        Return lines
-    End Function
-
     <Fact>
     Public Sub UsageOverThreeTiersGivesTheChargeTheBreakdownAndEveryStoredCompanysCharge()
         Window.TBDenDat11.Text = "True;0;500;100;10;200;20;30;0;0;"
@@ -33,11 +25,11 @@ Public Class ElectricityTests
         Window.BDen1.PerformClick()
 
         Assert.Equal("6230", Window.TBDen12.Text)
-        Dim lines As List(Of String) = Breakdown()
+        Dim breakdown As List(Of String) = Lines(Window.LBDen1)
         Assert.Equal({"基本料金 300", "100kWhまで(20) 2000", "200kWhまで(25) 2500", "200kWh超(30) 1500", "",
-                      "基本/最低+使用量 6300", "燃料費調整額 -50", "口座振替割引額 -20"}, lines.GetRange(0, 8))
-        Assert.StartsWith("消費税相当額 296.66", lines(8))
-        Assert.Equal("合計 6230", lines(9))
+                      "基本/最低+使用量 6300", "燃料費調整額 -50", "口座振替割引額 -20"}, breakdown.GetRange(0, 8))
+        Assert.StartsWith("消費税相当額 296.66", breakdown(8))
+        Assert.Equal("合計 6230", breakdown(9))
         ' 北海道電力 500+1000+2000+1500、東北電力（最低 50kWh）400+500+2000+1500
         Assert.Equal("5000", Window.TBDenDat21.Text)
         Assert.Equal("4400", Window.TBDenDat22.Text)
@@ -85,7 +77,7 @@ Public Class ElectricityTests
         Window.TBDen21.Text = "50"
         Enter(Window.TBDen11, "250")
         Window.BDen1.PerformClick()
-        Assert.Equal("最低料金50kWhまで 300", Breakdown()(0))
+        Assert.Equal("最低料金50kWhまで 300", Lines(Window.LBDen1)(0))
         Assert.Equal("5230", Window.TBDen12.Text)
 
         Window.RBDen21.PerformClick()

@@ -59,6 +59,14 @@ Public MustInherit Class FormTestBase
         Next
     End Sub
 
+    Protected Function Lines(ByVal list As ListBox) As List(Of String)
+        Dim texts As New List(Of String)
+        For Each item As Object In list.Items
+            texts.Add(CStr(item))
+        Next
+        Return texts
+    End Function
+
     ' 利用者がそのボックスを選んで入力したように
     Protected Sub Enter(ByVal box As TextBox, ByVal text As String)
         box.Focus()

@@ -5,14 +5,6 @@ Imports System.Text
 Public Class PagesTests
     Inherits FormTestBase
 
-    Private Function Lines(ByVal list As ListBox) As List(Of String)
-        Dim texts As New List(Of String)
-        For Each item As Object In list.Items
-            texts.Add(CStr(item))
-        Next
-        Return texts
-    End Function
-
     <Fact>
     Public Sub ALoanWithBonusMonthsIsSplitAndABadRateIsRefusedWithBlankResults()
         Window.TBKin11.Text = "1,000,000"
