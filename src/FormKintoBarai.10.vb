@@ -19,6 +19,8 @@ Partial Public Class FormKintoBarai
         TBKin31.Text = ""
         TBKin22.Text = ""
         TBKin23.Text = ""
+        TBKin32.Text = ""
+        LKin22.Text = ""
         Try
             Try
                 ' An unreadable bonus amount is shown as "0" and PayFlat keeps its default of
@@ -156,7 +158,8 @@ Partial Public Class FormKintoBarai
                                 LBDen1.Items.Add(TBDen27.Text & "kWhまで(" & TBDen28.Text & ") " & T(0))
                             End If
                         Else       '1段階の時
-                            T(0) = (U(1) - CSng(TBDen21.Text)) * CSng(TBDen25.Text)
+                            ' 最低料金の範囲内の使用量は第1単価を加えない
+                            T(0) = Max(0, U(1) - CSng(TBDen21.Text)) * CSng(TBDen25.Text)
                             T(1) = T(1) + T(0)
                             LBDen1.Items.Add(TBDen24.Text & "kWhまで(" & TBDen25.Text & ") " & T(0))
                         End If

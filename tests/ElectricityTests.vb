@@ -79,6 +79,10 @@ Public Class ElectricityTests
         Window.BDen1.PerformClick()
         Assert.Equal("最低料金50kWhまで 300", Lines(Window.LBDen1)(0))
         Assert.Equal("5230", Window.TBDen12.Text)
+        ' 最低料金の 50kWh に満たない使用量は最低料金 300 − 70
+        Enter(Window.TBDen11, "30")
+        Window.BDen1.PerformClick()
+        Assert.Equal("230", Window.TBDen12.Text)
 
         Window.RBDen21.PerformClick()
         Assert.False(Window.TBDen21.Visible)

@@ -19,7 +19,8 @@ Public Class PagesTests
 
         Window.TBKin12.Text = "101"
         Assert.Equal({"年利率は０＜年利率≦１００です"}, Answer(Sub() Window.BKin1.PerformClick()))
-        Assert.Equal({"", "", ""}, {Window.TBKin31.Text, Window.TBKin22.Text, Window.TBKin23.Text})
+        Assert.Equal({"", "", "", "", ""}, {Window.TBKin31.Text, Window.TBKin22.Text, Window.TBKin23.Text,
+                                            Window.TBKin32.Text, Window.LKin22.Text})
     End Sub
 
     <Fact>
