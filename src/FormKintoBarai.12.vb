@@ -93,6 +93,7 @@ Partial Public Class FormKintoBarai
         Dim backgroundColorBrush As Brush
         backgroundColorBrush = New SolidBrush(System.Drawing.Color.White)
         graphics.FillRectangle(backgroundColorBrush, 0, 0, pDrawWindow.Size.Width, pDrawWindow.Size.Height)
+        backgroundColorBrush.Dispose()
         pDrawWindow.Invalidate()
     End Sub
 #End Region
@@ -115,7 +116,9 @@ Partial Public Class FormKintoBarai
             Dim currentX, currentY As Integer
             currentX = e.X
             currentY = e.Y
-            graphics.DrawLine(New Pen(currentColorPanel.BackColor), oldX, oldY, currentX, currentY)
+            Using linePen As New Pen(currentColorPanel.BackColor)
+                graphics.DrawLine(linePen, oldX, oldY, currentX, currentY)
+            End Using
 
             ' This invalidates only the segment's bounding box. The +1 keeps a horizontal or
             ' vertical line from giving a zero-size rectangle. From (10,5) to (13,5) it covers
