@@ -1,3 +1,8 @@
+Imports System.Windows.Forms.DataGrid
+Imports System.Data.SqlClient
+Imports System.Globalization.DateTimeFormatInfo
+Imports systems = System.Collections
+
 Partial Public Class FormKintoBarai
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,0 @@
-Partial Public Class FormKintoBarai
-    Inherits System.Windows.Forms.Form
-
-End Class
