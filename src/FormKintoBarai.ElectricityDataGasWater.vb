@@ -11,12 +11,11 @@ Partial Public Class FormKintoBarai
         If DenDatFg = 0 Then Return
 
         Dim s As String = ""
-        Dim myEnd As Boolean = True
 
         ' Select Case True runs the first Case whose Checked is True. The radio that is being
         ' unchecked also raises CheckedChanged, so one switch can call DenDatSet twice, both times
         ' for the newly checked preset.
-        Select Case myEnd
+        Select Case True
 
             Case RBDenDat1.Checked
                 DenDatSet(TBDenDat1.Text)
@@ -86,9 +85,7 @@ Partial Public Class FormKintoBarai
         TBDen27.Text & ";" & TBDen28.Text & ";" & _
         TBDen30.Text & ";" & TBDen31.Text & ";" & TBDen32.Text & ";"
 
-        Dim myEnd As Boolean = True
-
-        Select Case myEnd
+        Select Case True
 
             Case RBDenDat1.Checked
                 TBDenDat1.Text = s

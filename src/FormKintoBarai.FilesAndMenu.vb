@@ -331,7 +331,7 @@ Partial Public Class FormKintoBarai
             Next
             sw.Close()
         Catch ex As Exception
-            Dim answer As MsgBoxResult = MsgBox("光熱費記録の保存(KinKou3Kou.csv)に失敗しました", MsgBoxStyle.OKOnly, "光熱費記録")
+            MsgBox("光熱費記録の保存(KinKou3Kou.csv)に失敗しました", MsgBoxStyle.OKOnly, "光熱費記録")
         End Try
     End Sub
 
@@ -431,8 +431,7 @@ Partial Public Class FormKintoBarai
                             LBSui1.Size = New System.Drawing.Size(236, 146)
                         End If
                     Case Else
-                        Dim answer As MsgBoxResult = _
-                            MsgBox("このページでリスト表示はありません", MsgBoxStyle.OKOnly, "リスト")
+                        MsgBox("このページでリスト表示はありません", MsgBoxStyle.OKOnly, "リスト")
                 End Select
             Else
                 Select Case TabControlKinKou.SelectedIndex
@@ -440,8 +439,7 @@ Partial Public Class FormKintoBarai
                     ' here rather than show the message.
                     Case 1, 3, 4, 5
                     Case Else
-                        Dim answer As MsgBoxResult = _
-                            MsgBox("このページでリスト表示はありません", MsgBoxStyle.OKOnly, "リスト")
+                        MsgBox("このページでリスト表示はありません", MsgBoxStyle.OKOnly, "リスト")
                 End Select
             End If
 
@@ -493,7 +491,6 @@ Partial Public Class FormKintoBarai
             End If
         End If
         If STR1 = "バージョン情報" Then
-            Dim answer As MsgBoxResult = _
             MsgBox("均等払い・光熱費 v3.6.1 cf1" & _
             vbCrLf & _
             "作成 2009年01月14日" & _
