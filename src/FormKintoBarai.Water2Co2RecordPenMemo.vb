@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class FormKintoBarai
     Inherits System.Windows.Forms.Form
 
-#Region " System 収支画面に切り替える "
+#Region " 水道料金② "
     Private Sub TBSui2_Set_Out(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PSui2_1.Click, PSui2_2.Click, PSui2_3.Click, TPSui2.Click
         ' Every click moves this panel back to a fixed spot and resets UpDoFg to 0, even if the
         ' conversions below fail.
@@ -78,7 +78,7 @@ Partial Public Class FormKintoBarai
     Private Sub BKouKir1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BKouKir1.Click '光熱費記録
         Select Case Me.DGKouKir.TableStyles(0).GridColumnStyles(Me.DGKouKir.CurrentCell.ColumnNumber).MappingName()
             Case "電気", "ガス", "水道"
-                MsgBox("このセルへは書き込めません", 0, "光熱費記録")
+                MsgBox("このセルへは書き込めません", MsgBoxStyle.OKOnly, "光熱費記録")
             Case Else
                 ' This repeats the column check because the button can be pressed without a
                 ' cell-change event.
@@ -98,7 +98,7 @@ Partial Public Class FormKintoBarai
     End Sub
 #End Region
 
-#Region " YYYYYYYYYYYYYYYYYYYYYYYYYYY CreateControl YYYYYYYYYYYYYYYYY "
+#Region " ペンメモ描画 "
     Private Sub pDrawWindow_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pDrawWindow.Paint
         e.Graphics.DrawImage(bitmap, 0, 0)
     End Sub
@@ -139,7 +139,7 @@ Partial Public Class FormKintoBarai
     End Sub
 #End Region
 
-#Region " PPPPP Pen_PPPPPPPPPP "
+#Region " ペンの色 "
 
     ' A panel holding current color.
 
